@@ -132,8 +132,8 @@ Partial Class Form3
         'Panel6
         '
         Me.Panel6.Controls.Add(Me.WebBrowser2)
-        Me.Panel6.Location = New System.Drawing.Point(150, 40)
-        Me.Panel6.Size = New System.Drawing.Size(820, 600)
+        Me.Panel6.Location = New System.Drawing.Point(150, 350)
+        Me.Panel6.Size = New System.Drawing.Size(820, 320)
         Me.Panel6.Visible = False
         '
         'WebBrowser2
@@ -172,8 +172,8 @@ Partial Class Form3
         Me.Panel7.Controls.Add(Me.Button22)
         Me.Panel7.Controls.Add(Me.MenuStrip4)
         Me.Panel7.Controls.Add(Me.RichTextBox1)
-        Me.Panel7.Location = New System.Drawing.Point(150, 40)
-        Me.Panel7.Size = New System.Drawing.Size(600, 450)
+        Me.Panel7.Location = New System.Drawing.Point(560, 40)
+        Me.Panel7.Size = New System.Drawing.Size(410, 300)
         Me.Panel7.Visible = False
         '
         'Label8
@@ -184,7 +184,7 @@ Partial Class Form3
         '
         'Button22
         '
-        Me.Button22.Location = New System.Drawing.Point(522, 0)
+        Me.Button22.Location = New System.Drawing.Point(332, 0)
         Me.Button22.Size = New System.Drawing.Size(75, 25)
         Me.Button22.Text = "Close"
         '
@@ -193,7 +193,7 @@ Partial Class Form3
         Me.MenuStrip4.Dock = System.Windows.Forms.DockStyle.None
         Me.MenuStrip4.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem2, Me.EditToolStripMenuItem})
         Me.MenuStrip4.Location = New System.Drawing.Point(0, 26)
-        Me.MenuStrip4.Size = New System.Drawing.Size(600, 24)
+        Me.MenuStrip4.Size = New System.Drawing.Size(410, 24)
         '
         'FileToolStripMenuItem2
         '
@@ -252,7 +252,7 @@ Partial Class Form3
         'RichTextBox1
         '
         Me.RichTextBox1.Location = New System.Drawing.Point(0, 52)
-        Me.RichTextBox1.Size = New System.Drawing.Size(600, 398)
+        Me.RichTextBox1.Size = New System.Drawing.Size(410, 248)
         '
         'Button14
         '
