@@ -161,7 +161,7 @@ Public Class Form3Tests
 
     <Fact>
     Sub PrintPutsTheTextOnThePrintedPage()
-        Dim folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim folder = Directory.CreateDirectory(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")).FullName
         Dim text = "printed " & Guid.NewGuid().ToString("N")
         desktop.RichTextBox1.Text = text
         Dim started = Date.Now.AddSeconds(-1)
