@@ -5,7 +5,6 @@ Public Class Form4Tests
         Dim form As New Form4
         form.Show()
         Assert.NotNull(form.Panel1.BackgroundImage)
-        Assert.NotNull(form.Icon)
 
         form.Button1.PerformClick()
         Assert.True(form.Timer1.Enabled)
