@@ -170,6 +170,7 @@ Public Class Form3Tests
         Dim printed As String = ""
         Do Until printed.Contains(text) OrElse Date.Now > started.AddSeconds(60)
             Threading.Thread.Sleep(500)
+            printed = ""
             For Each pdf In Directory.GetFiles(folder, "*.pdf").Where(Function(f) File.GetLastWriteTime(f) >= started)
                 Dim pdftotext = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
                 printed &= pdftotext.StandardOutput.ReadToEnd()
