@@ -18,7 +18,7 @@ Public Class Form4Tests
         For tick = 2 To 50
             Raise(form.Timer1, "OnTick")
         Next
-        Assert.Equal("100 %", form.Label1.Text)
+        Assert.Equal("The OS is log off please go furter", form.Label1.Text)
         form.Button1.PerformClick()
         Assert.True(form.IsDisposed)
     End Sub
