@@ -54,14 +54,14 @@ Partial Class Form3
         Me.ExitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UndoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RendoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RedoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.FrontToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FontToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ColorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
         Me.CopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PeaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PasteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         Me.Button14 = New System.Windows.Forms.Button()
         Me.Button17 = New System.Windows.Forms.Button()
@@ -218,20 +218,20 @@ Partial Class Form3
         '
         'EditToolStripMenuItem
         '
-        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem, Me.RendoToolStripMenuItem, Me.ToolStripSeparator3, Me.FrontToolStripMenuItem, Me.ColorToolStripMenuItem, Me.ToolStripSeparator4, Me.CopyToolStripMenuItem, Me.CutToolStripMenuItem, Me.PeaseToolStripMenuItem})
+        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem, Me.RedoToolStripMenuItem, Me.ToolStripSeparator3, Me.FontToolStripMenuItem, Me.ColorToolStripMenuItem, Me.ToolStripSeparator4, Me.CopyToolStripMenuItem, Me.CutToolStripMenuItem, Me.PasteToolStripMenuItem})
         Me.EditToolStripMenuItem.Text = "Edit"
         '
         'UndoToolStripMenuItem
         '
         Me.UndoToolStripMenuItem.Text = "Undo"
         '
-        'RendoToolStripMenuItem
+        'RedoToolStripMenuItem
         '
-        Me.RendoToolStripMenuItem.Text = "Rendo"
+        Me.RedoToolStripMenuItem.Text = "Rendo"
         '
-        'FrontToolStripMenuItem
+        'FontToolStripMenuItem
         '
-        Me.FrontToolStripMenuItem.Text = "Front"
+        Me.FontToolStripMenuItem.Text = "Front"
         '
         'ColorToolStripMenuItem
         '
@@ -245,9 +245,9 @@ Partial Class Form3
         '
         Me.CutToolStripMenuItem.Text = "Cut"
         '
-        'PeaseToolStripMenuItem
+        'PasteToolStripMenuItem
         '
-        Me.PeaseToolStripMenuItem.Text = "Pease"
+        Me.PasteToolStripMenuItem.Text = "Pease"
         '
         'RichTextBox1
         '
@@ -356,14 +356,14 @@ Partial Class Form3
     Friend WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RendoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RedoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents FrontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PeaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WebBrowser2 As System.Windows.Forms.WebBrowser
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
 End Class

@@ -85,7 +85,7 @@ Public Class Form3
         RichTextBox1.Undo()
     End Sub
 
-    Private Sub RendoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RendoToolStripMenuItem.Click
+    Private Sub RedoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedoToolStripMenuItem.Click
         RichTextBox1.Redo()
     End Sub
 
@@ -97,11 +97,11 @@ Public Class Form3
         RichTextBox1.Cut()
     End Sub
 
-    Private Sub PeaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PeaseToolStripMenuItem.Click
+    Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
         RichTextBox1.Paste()
     End Sub
 
-    Private Sub FrontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FrontToolStripMenuItem.Click
+    Private Sub FontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontToolStripMenuItem.Click
         Dim dialog As New FontDialog
         If dialog.ShowDialog() = DialogResult.OK Then
             RichTextBox1.SelectionFont = dialog.Font

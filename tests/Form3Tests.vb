@@ -89,7 +89,7 @@ Public Class Form3Tests
         editor.SelectedText = "Hello"
         desktop.UndoToolStripMenuItem.PerformClick()
         Assert.Equal("", editor.Text)
-        desktop.RendoToolStripMenuItem.PerformClick()
+        desktop.RedoToolStripMenuItem.PerformClick()
         Assert.Equal("Hello", editor.Text)
         desktop.NewToolStripMenuItem.PerformClick()
         Assert.Equal("", editor.Text)
@@ -102,32 +102,32 @@ Public Class Form3Tests
         editor.Select(0, 3)
         desktop.CopyToolStripMenuItem.PerformClick()
         editor.Select(7, 0)
-        desktop.PeaseToolStripMenuItem.PerformClick()
+        desktop.PasteToolStripMenuItem.PerformClick()
         ' Mono's RichTextBox ends pasted text with a line break.
         Assert.Equal("one twoone", editor.Text.TrimEnd())
         editor.Select(4, 3)
         desktop.CutToolStripMenuItem.PerformClick()
         Assert.Equal("one one", editor.Text.TrimEnd())
         editor.Select(0, 0)
-        desktop.PeaseToolStripMenuItem.PerformClick()
+        desktop.PasteToolStripMenuItem.PerformClick()
         Assert.Equal("twoone one", editor.Text.TrimEnd())
     End Sub
 
     <Fact>
-    Sub FrontSetsTheChosenFontOnTheSelectionUnlessCancelled()
+    Sub FontSetsTheChosenFontOnTheSelectionUnlessCancelled()
         Dim editor = desktop.RichTextBox1
         editor.Text = "big"
         editor.SelectAll()
         Dim before = editor.SelectionFont.Size
         Answer("Font", Sub(dialog) Find(Of Button)(dialog, "Cancel").PerformClick())
-        desktop.FrontToolStripMenuItem.PerformClick()
+        desktop.FontToolStripMenuItem.PerformClick()
         Assert.Equal(before, editor.SelectionFont.Size)
 
         Answer("Font", Sub(dialog)
                            Find(Of ListBox)(dialog, "8").Text = "20"
                            Find(Of Button)(dialog, "OK").PerformClick()
                        End Sub)
-        desktop.FrontToolStripMenuItem.PerformClick()
+        desktop.FontToolStripMenuItem.PerformClick()
         Assert.Equal(20.0F, editor.SelectionFont.Size)
     End Sub
 
